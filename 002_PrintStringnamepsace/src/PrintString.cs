@@ -1,0 +1,79 @@
+using System.Windows.Forms;
+using System.Drawing;
+using System.Drawing.Printing;
+
+namespace PrintString_namepsace
+{
+    public class PrintString
+    {
+        private System.Drawing.Printing.PrintDocument printDocument1 { get; set; }
+        private PrintDialog printDialog1 { get; set; }
+        private string textToPrint { get; set; }
+        private Font textFont { get; set; }
+        private Color textColor { get; set; }
+
+        public PrintString()
+        {
+            InitializeComponents();
+        }
+        /// <summary>
+        /// Font and colour default to the control defaults; the parameterless constructor leaves
+        /// them unset.
+        /// </summary>
+        public PrintString(string s1)
+            : this()
+        {
+            textToPrint = s1;
+            textFont = Control.DefaultFont;
+            textColor = Control.DefaultForeColor;
+        }
+        public PrintString(string s1, Font f1)
+            : this(s1)
+        {
+            textFont = f1;
+        }
+        public PrintString(string s1, Font f1, Color c1)
+            : this(s1, f1)
+        {
+            textColor = c1;
+        }
+        private void InitializeComponents()
+        {
+            printDocument1 = new PrintDocument();
+            printDialog1 = new PrintDialog();
+
+            printDocument1.PrintPage += new PrintPageEventHandler(this.printDocument1_PrintPage);
+            printDialog1.Document = printDocument1;
+            printDialog1.UseEXDialog = true;
+        }
+        private void printDocument1_PrintPage(object sender, PrintPageEventArgs e)
+        {
+            int chars = 0;
+            int lines = 0;
+            Brush brush = new SolidBrush(textColor);
+            // LineLimit stops partial lines at the bottom, so chars from MeasureString matches
+            // what DrawString shows.
+            StringFormat format = new StringFormat(StringFormatFlags.LineLimit);
+
+            e.Graphics.MeasureString(textToPrint, textFont, e.MarginBounds.Size, format, out chars, out lines);
+            e.Graphics.DrawString(textToPrint, textFont, brush, e.MarginBounds, format);
+
+            // Drop the characters that fit on this page so the next PrintPage call starts where
+            // this one stopped; the text field is consumed, so calling Print a second time prints
+            // nothing.
+            textToPrint = textToPrint.Substring(chars);
+
+            // Printing continues page by page until the remaining text is empty.
+            e.HasMorePages = textToPrint.Length > 0;
+        }
+
+        public void Print()
+        {
+            if (printDialog1.ShowDialog() == System.Windows.Forms.DialogResult.OK)
+            {
+                printDocument1.Print();
+            }
+        }
+
+    }
+}
