@@ -52,9 +52,9 @@ Public Class Record
             GroupBox1.Text = "Standing by"
             btnClose.Enabled = True
 
-            ' The temporary file is put at the root of the system drive, for example "C:\rec.wav"
-            ' when the system directory is on C.
-            sSource = System.Environment.SystemDirectory.Substring(0, 1) & ":" & "\rec.wav"
+            ' The temporary file is put at the root of the drive that holds the temporary folder,
+            ' for example "C:\rec.wav" on Windows and "/rec.wav" under Mono.
+            sSource = Path.GetPathRoot(Path.GetTempPath()) & "rec.wav"
             SaveFileDialog1.Title = "Save Recording As..."
             SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Sounds" & "\"
             SaveFileDialog1.Filter = "Wave (*.wav)|*.wav"
