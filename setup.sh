@@ -17,8 +17,9 @@ if ! grep -q '^FileDevice Yes' /etc/cups/cups-files.conf; then
     echo 'FileDevice Yes' >> /etc/cups/cups-files.conf
     pkill -HUP -x cupsd || true
 fi
-pgrep -x cupsd >/dev/null || cupsd
-for i in $(seq 50); do lpstat -r | grep -q '^scheduler is running' && break; sleep 0.2; done
+running() { lpstat -r | grep -q '^scheduler is running'; }
+running || cupsd
+for i in $(seq 50); do running && break; sleep 0.2; done
 lpstat -p PrintFile >/dev/null 2>&1 ||
     lpadmin -p PrintFile -E -v file:///tmp/PrintFile.ps -m drv:///sample.drv/generic.ppd
 lpadmin -d PrintFile
