@@ -8,17 +8,17 @@ namespace PrintString_namepsace
     {
         private System.Drawing.Printing.PrintDocument printDocument1 { get; set; }
         private PrintDialog printDialog1 { get; set; }
-        private string textToPrint { get; set; }
-        private Font textFont { get; set; }
-        private Color textColor { get; set; }
+        private string textToPrint { get; set; } = "";
+        private Font textFont { get; set; } = Control.DefaultFont;
+        private Color textColor { get; set; } = Control.DefaultForeColor;
 
         public PrintString()
         {
             InitializeComponents();
         }
         /// <summary>
-        /// Font and colour default to the control defaults; the parameterless constructor leaves
-        /// them unset.
+        /// Font and colour default to the control defaults; the parameterless constructor also
+        /// leaves the text empty.
         /// </summary>
         public PrintString(string s1)
             : this()
@@ -57,14 +57,17 @@ namespace PrintString_namepsace
 
             e.Graphics.MeasureString(textToPrint, textFont, e.MarginBounds.Size, format, out chars, out lines);
             e.Graphics.DrawString(textToPrint, textFont, brush, e.MarginBounds, format);
+            brush.Dispose();
+            format.Dispose();
 
             // Drop the characters that fit on this page so the next PrintPage call starts where
             // this one stopped; the text field is consumed, so calling Print a second time prints
             // nothing.
             textToPrint = textToPrint.Substring(chars);
 
-            // Printing continues page by page until the remaining text is empty.
-            e.HasMorePages = textToPrint.Length > 0;
+            // Printing continues page by page until the remaining text is empty, or stops when not
+            // even one line fits between the margins, since no later page would take any more.
+            e.HasMorePages = chars > 0 && textToPrint.Length > 0;
         }
 
         public void Print()

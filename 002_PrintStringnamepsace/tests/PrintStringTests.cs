@@ -1,4 +1,5 @@
 using System;
+using System.Drawing;
 using System.IO;
 using System.Linq;
 using System.Text.RegularExpressions;
@@ -17,8 +18,8 @@ public class PrintStringTests
 
     static readonly string LongText = string.Join(" ", Enumerable.Range(0, 3000).Select(i => "word" + i));
 
-    // Prints the text, answering the print dialog from a timer that ticks inside it.
-    static void PrintAnswering(Func<Form, IButtonControl> button)
+    // Prints, answering the print dialog from a timer that ticks inside it.
+    static void PrintAnswering(Func<Form, IButtonControl> button, PrintString printer = null)
     {
         File.Delete(Printed);
         using (var timer = new System.Windows.Forms.Timer { Interval = 200 })
@@ -32,21 +33,41 @@ public class PrintStringTests
                 button(dialog).PerformClick();
             };
             timer.Start();
-            new PrintString(LongText).Print();
+            (printer ?? new PrintString(LongText)).Print();
         }
     }
 
-    [Fact]
-    public void OkPrintsTheTextOverSeveralPages()
+    // Waits for the printed PostScript and counts its pages.
+    static int PrintedPages()
     {
-        PrintAnswering(dialog => dialog.AcceptButton);
         string postScript = "";
         for (int i = 0; i < 150 && !postScript.Contains("%%EOF"); i++)
         {
             Thread.Sleep(200);
             postScript = File.Exists(Printed) ? File.ReadAllText(Printed) : "";
         }
-        Assert.True(Regex.Matches(postScript, "^%%Page:", RegexOptions.Multiline).Count > 1);
+        return Regex.Matches(postScript, "^%%Page:", RegexOptions.Multiline).Count;
+    }
+
+    [Fact]
+    public void OkPrintsTheTextOverSeveralPages()
+    {
+        PrintAnswering(dialog => dialog.AcceptButton);
+        Assert.True(PrintedPages() > 1);
+    }
+
+    [Fact]
+    public void OkEndsAfterOnePageWithNoTextOrALineTallerThanThePage()
+    {
+        PrintAnswering(dialog => dialog.AcceptButton, new PrintString());
+        Assert.Equal(1, PrintedPages());
+
+        // On a thread of its own, so that a print that never ends fails the test.
+        var printing = new Thread(() => PrintAnswering(dialog => dialog.AcceptButton,
+            new PrintString("Tall", new Font(FontFamily.GenericSerif, 1000)))) { IsBackground = true };
+        printing.Start();
+        Assert.True(printing.Join(60000));
+        Assert.Equal(1, PrintedPages());
     }
 
     [Fact]
