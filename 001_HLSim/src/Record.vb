@@ -72,6 +72,7 @@ Public Class Record
                     ' as True here.
                     If mciSendString(b, a, 0, 0) Then
                         MessageBox.Show("Problem creating sound. Please check all paths")
+                        mciSendString("close recsound", "", 0, 0)
                     Else
                         'Close the object
                         Dim aa, bb As String
@@ -88,6 +89,9 @@ Public Class Record
                 Catch ex As Exception
                     Throw New Exception("This is the error: " & ex.Message)
                 End Try
+            Else
+                ' Nothing is saved, so release the alias for the next Start.
+                mciSendString("close recsound", "", 0, 0)
             End If
         End If
 

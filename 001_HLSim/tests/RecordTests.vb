@@ -37,7 +37,7 @@ Public Class RecordTests
     End Sub
 
     <Fact>
-    Public Sub NothingIsWrittenWhenCancelledOrWhenTheTemporarySaveFails()
+    Public Sub NothingIsWrittenWhenCancelledOrWhenTheTemporarySaveFailsAndTheNextRecordingStartsAfresh()
         RecordASecond(Sub(dlg) CType(dlg.CancelButton, Button).PerformClick()).Dispose()
         Assert.Empty(Directory.GetFiles(folder))
 
@@ -59,6 +59,10 @@ Public Class RecordTests
         Assert.False(File.Exists(target))
         ' Mono's message box draws its text itself: the code's "Problem creating sound" message.
         Assert.Equal({"MessageBoxForm"}, messages)
+
+        ' Only this second is saved, none of the two recordings before it.
+        RecordASecond(AddressOf SaveAs).Dispose()
+        Assert.True(BitConverter.ToInt32(File.ReadAllBytes(target), 40) < 2 * 11025)
     End Sub
 
 End Class
