@@ -24,9 +24,7 @@ Module startupModule
             ' An argument such as "/u=ID" splits into "/u" and the product code passed to msiexec.
             Dim argSeg() As String = args1.Split("="c)
             If argSeg.Length < 2 Then
-                If argSeg.Length > 1 Then
-                    Exit Sub
-                End If
+                Continue For
             End If
 
             If argSeg(0).Equals("/u", StringComparison.CurrentCultureIgnoreCase) Then
