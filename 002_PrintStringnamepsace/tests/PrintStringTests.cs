@@ -19,7 +19,7 @@ public class PrintStringTests
     static readonly string LongText = string.Join(" ", Enumerable.Range(0, 3000).Select(i => "word" + i));
 
     // Prints, answering the print dialog from a timer that ticks inside it.
-    static void PrintAnswering(Func<Form, IButtonControl> button, PrintString printer = null)
+    static void PrintAnswering(PrintString printer, Func<Form, IButtonControl> button)
     {
         File.Delete(Printed);
         using (var timer = new System.Windows.Forms.Timer { Interval = 200 })
@@ -33,7 +33,7 @@ public class PrintStringTests
                 button(dialog).PerformClick();
             };
             timer.Start();
-            (printer ?? new PrintString(LongText)).Print();
+            printer.Print();
         }
     }
 
@@ -52,19 +52,19 @@ public class PrintStringTests
     [Fact]
     public void OkPrintsTheTextOverSeveralPages()
     {
-        PrintAnswering(dialog => dialog.AcceptButton);
+        PrintAnswering(new PrintString(LongText), dialog => dialog.AcceptButton);
         Assert.True(PrintedPages() > 1);
     }
 
     [Fact]
     public void OkEndsAfterOnePageWithNoTextOrALineTallerThanThePage()
     {
-        PrintAnswering(dialog => dialog.AcceptButton, new PrintString());
+        PrintAnswering(new PrintString(), dialog => dialog.AcceptButton);
         Assert.Equal(1, PrintedPages());
 
         // On a thread of its own, so that a print that never ends fails the test.
-        var printing = new Thread(() => PrintAnswering(dialog => dialog.AcceptButton,
-            new PrintString("Tall", new Font(FontFamily.GenericSerif, 1000)))) { IsBackground = true };
+        var tall = new PrintString("Tall", new Font(FontFamily.GenericSerif, 1000));
+        var printing = new Thread(() => PrintAnswering(tall, dialog => dialog.AcceptButton)) { IsBackground = true };
         printing.Start();
         Assert.True(printing.Join(60000));
         Assert.Equal(1, PrintedPages());
@@ -73,7 +73,7 @@ public class PrintStringTests
     [Fact]
     public void CancelPrintsNothing()
     {
-        PrintAnswering(dialog => dialog.CancelButton);
+        PrintAnswering(new PrintString(LongText), dialog => dialog.CancelButton);
         Thread.Sleep(3000);
         Assert.False(File.Exists(Printed));
     }
