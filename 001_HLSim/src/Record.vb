@@ -16,8 +16,6 @@ Public Class Record
 
         Dim sSource As String
         Dim sTarget As String
-        Dim a As String
-        Dim b As String
 
         If btnRecord.Text = "Start" Then
 
@@ -28,24 +26,18 @@ Public Class Record
             btnClose.Enabled = False
 
             'Open sound
-            a = "open new Type waveaudio Alias recsound"
-            b = ""
             ' Every MCI command refers to the device by the alias "recsound", so open, record,
             ' pause, save and close must all use the same name.
-            mciSendString(a, b, 0, 0)
+            mciSendString("open new Type waveaudio Alias recsound", "", 0, 0)
             'Start recording
-            b = "record recsound"
-            a = ""
-            mciSendString(b, a, 0, 0)
+            mciSendString("record recsound", "", 0, 0)
 
         ElseIf btnRecord.Text = "Stop" Then
 
             'Pause the sound
-            b = "pause recsound"
             ' Pausing keeps the captured audio in the open device, so the save command below can
             ' still write it.
-            a = ""
-            mciSendString(b, a, 0, 0)
+            mciSendString("pause recsound", "", 0, 0)
             btnRecord.Text = "Start"
             btnRecord.Image = My.Resources.Record_Red_icon
             btnRecord.FlatStyle = Windows.Forms.FlatStyle.Standard
@@ -66,20 +58,15 @@ Public Class Record
                 'Save sound
 
                 Try
-                    b = "save recsound " & sSource
-                    a = ""
                     ' mciSendString returns zero on success, so any nonzero error code is treated
                     ' as True here.
-                    If mciSendString(b, a, 0, 0) Then
+                    If mciSendString("save recsound " & sSource, "", 0, 0) Then
                         MessageBox.Show("Problem creating sound. Please check all paths")
                         mciSendString("close recsound", "", 0, 0)
                     Else
                         'Close the object
-                        Dim aa, bb As String
                         ' Closing releases the alias so a later Start can open "recsound" again.
-                        aa = "close recsound"
-                        bb = ""
-                        mciSendString(aa, bb, 0, 0)
+                        mciSendString("close recsound", "", 0, 0)
 
                         ' Overwrite is True, so an existing file with the chosen name is replaced.
                         File.Copy(sSource, sTarget, True)
