@@ -20,22 +20,22 @@ namespace PrintString_namepsace
         /// Font and colour default to the control defaults; the parameterless constructor also
         /// leaves the text empty.
         /// </summary>
-        public PrintString(string s1)
+        public PrintString(string text)
             : this()
         {
-            textToPrint = s1;
+            textToPrint = text;
             textFont = Control.DefaultFont;
             textColor = Control.DefaultForeColor;
         }
-        public PrintString(string s1, Font f1)
-            : this(s1)
+        public PrintString(string text, Font font)
+            : this(text)
         {
-            textFont = f1;
+            textFont = font;
         }
-        public PrintString(string s1, Font f1, Color c1)
-            : this(s1, f1)
+        public PrintString(string text, Font font, Color color)
+            : this(text, font)
         {
-            textColor = c1;
+            textColor = color;
         }
         private void InitializeComponents()
         {
