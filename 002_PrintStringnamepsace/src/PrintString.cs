@@ -24,8 +24,6 @@ namespace PrintString_namepsace
             : this()
         {
             textToPrint = text;
-            textFont = Control.DefaultFont;
-            textColor = Control.DefaultForeColor;
         }
         public PrintString(string text, Font font)
             : this(text)
